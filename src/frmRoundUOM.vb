@@ -76,13 +76,13 @@ Public Class frmRoundUOM
         Dim Divisor1 As Double = ApplicationLibrary.GetPackDivisor(oItem.ItemObject, oItem.UOMLevel)
         Dim Divisor2 As Double = ApplicationLibrary.GetPackDivisor( _
                    oItem.ItemObject, _
-                   CByte(CInt(ogUOM.SelectedButton.Name.Right(1))) _
+                   CByte(ogUOM.SelectedButton.Name.Right(1)) _
                    )
 
         ' Converts the quantity into the selected unit and back again after rounding. For example,
         ' with Qty 30, Divisor1 1 and Divisor2 12, TempQty is 2.5, so Ceiling gives 36 and Floor
         ' gives 24.
-        Dim TempQty As Double = CType(oItem.Qty * Divisor1 / Divisor2, Double)
+        Dim TempQty As Double = oItem.Qty * Divisor1 / Divisor2
         ' The mode is matched by control name, so a new rounding button needs its own Case here.
         Select Case ogRounding.SelectedButton.Name
 
