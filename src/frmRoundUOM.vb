@@ -99,7 +99,7 @@ Public Class frmRoundUOM
         lblText2.Text = String.Format("{0} to {1}", NewQty.ToString, oItem.UOMCode)
     End Sub
 
-    Private Sub ogRounding_SelectedButtonChanged(sender As Object, e As NORVORA.myEventArguments.ValueChangedEventArgs) Handles ogUOM.SelectedButtonChanged, ogRounding.SelectedButtonChanged
+    Private Sub OptionGroup_SelectedButtonChanged(sender As Object, e As NORVORA.myEventArguments.ValueChangedEventArgs) Handles ogUOM.SelectedButtonChanged, ogRounding.SelectedButtonChanged
         CalculateQtyAndDisplayText()
     End Sub
 End Class
